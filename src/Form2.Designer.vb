@@ -31,7 +31,6 @@ Partial Class Form2
         Me.TextBox1.Location = New System.Drawing.Point(0, 0)
         Me.TextBox1.Multiline = True
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
         Me.TextBox1.Size = New System.Drawing.Size(484, 361)
         Me.TextBox1.TabIndex = 0
         '
