@@ -34,10 +34,6 @@ Namespace RLaboratory.Windows
         Public Property LineDirection As Directions = Directions.None
         Public Property Shape As ShapeStyles = ShapeStyles.Rectangle
 
-        Public Sub New()
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer, True)
-        End Sub
-
         ' The corners of the shape, inside the control's client area.
         Private Function Outline() As Point()
             Dim r As Integer = Width - 1, b As Integer = Height - 1

@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports WindowsApplication1
-Imports Xunit
-
 ' Each test opens Form1 as the program's start makes it, clicks as a user does and reads the window.
 Public Class Form1Tests
     Implements IDisposable
@@ -28,7 +24,7 @@ Public Class Form1Tests
         form.Close()
     End Sub
 
-    ' Runs the click; returns the text of each message box it shows, closing each one.
+    ' Runs the click; returns the text of each message box it shows (Mono's MessageBoxForm), closing each one.
     Private Shared Function MessagesOf(click As Action) As List(Of String)
         Dim texts As New List(Of String)
         Dim field As FieldInfo = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
