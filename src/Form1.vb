@@ -23,8 +23,8 @@ Public Class Form1
         Dim 先端R As Decimal = Nothing
         Dim ビット直径 As Decimal = Nothing
         Try
-            If TextBox1.Text = "" Then MsgBox("呼び径および直径を入力してください。")
-            If TextBox2.Text = "" Then MsgBox("ｘの値を入力してください。")
+            If TextBox1.Text = "" Then MsgBox("呼び径および直径を入力してください。") : Exit Sub
+            If TextBox2.Text = "" Then MsgBox("ｘの値を入力してください。") : Exit Sub
             呼び径 = TextBox1.Text
             ビット直径 = TextBox2.Text
             If 呼び径 = 0 Then
