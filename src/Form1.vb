@@ -21,27 +21,27 @@ Public Class Form1
         Dim 呼び径 As Decimal = Nothing
         Dim 確定直径 As Decimal = Nothing
         Dim 先端R As Decimal = Nothing
-        Dim ビット直径 As Decimal = Nothing
+        Dim xの値 As Decimal = Nothing
         Try
             If TextBox1.Text = "" Then MsgBox("呼び径および直径を入力してください。") : Exit Sub
             If TextBox2.Text = "" Then MsgBox("ｘの値を入力してください。") : Exit Sub
             呼び径 = TextBox1.Text
-            ビット直径 = TextBox2.Text
+            xの値 = TextBox2.Text
             If 呼び径 = 0 Then
                 MsgBox("呼び径に「0」は代入できません。")
                 Exit Sub
             End If
             ' Zero x would divide by zero in the radius formula.
-            If ビット直径 = 0 Then
+            If xの値 = 0 Then
                 MsgBox("Ｘに「0」は代入できません。")
                 Exit Sub
             End If
             ' x may equal D/2: D=10, x=5 gives r=5, a full hemisphere.
-            If 2 * ビット直径 > 呼び径 Then
+            If 2 * xの値 > 呼び径 Then
                 MsgBox("呼び径はＸの２倍より大きくなければなりません。")
                 Exit Sub
             End If
-            先端R = ビット直径 / 2 + 呼び径 * 呼び径 / ビット直径 / 8
+            先端R = xの値 / 2 + 呼び径 * 呼び径 / xの値 / 8
             確定直径 = Math.Round(先端R, 3, MidpointRounding.AwayFromZero)
             Label4.Font = New Font(Label4.Font.Name, 18, Label4.Font.Style Or FontStyle.Bold)
             Label4.Text = 確定直径
