@@ -19,7 +19,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim 呼び径 As Decimal = Nothing
-        Dim 確定直径 As Decimal = Nothing
+        Dim 確定R As Decimal = Nothing
         Dim 先端R As Decimal = Nothing
         Dim xの値 As Decimal = Nothing
         Try
@@ -42,9 +42,9 @@ Public Class Form1
                 Exit Sub
             End If
             先端R = xの値 / 2 + 呼び径 * 呼び径 / xの値 / 8
-            確定直径 = Math.Round(先端R, 3, MidpointRounding.AwayFromZero)
+            確定R = Math.Round(先端R, 3, MidpointRounding.AwayFromZero)
             Label4.Font = New Font(Label4.Font.Name, 18, Label4.Font.Style Or FontStyle.Bold)
-            Label4.Text = 確定直径
+            Label4.Text = 確定R
             Label5.Visible = True
             Label5.Text = "先端のＲは"
         Catch ex As InvalidCastException
